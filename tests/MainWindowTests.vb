@@ -1,0 +1,105 @@
+Imports System.Reflection
+
+Public Class MainWindowTests
+
+    Private Shared Function Field(ByVal form As frmMain, ByVal name As String) As Object
+        Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheTabsWithTheLastFoldersAndTheDefaultOptions()
+        Dim settings = Global.TheoraConverterDotNet.My.MySettings.Default
+        settings.LastUsedInputFolder = "/media/in"
+        settings.LastUsedOutputFolder = "/media/out"
+        Using form As frmMain = ShowMainWindow()
+            Assert.Equal(8, form.TabControl.TabPages.Count)
+            Assert.Equal("/media/out", form.txtOutputPath.Text)
+            Assert.Equal("/media/in", form.dlgInputFiles.InitialDirectory)
+            Assert.Equal(4, form.cmbPostProcessingPresets.Items.Count)
+            Assert.Equal("default", form.cmbPostProcessingPresets.SelectedValue)
+            Assert.StartsWith(" --videobitrate 1000 --pp default --audiobitrate 128 --two-pass --soft-target", form.txtArguments.Text)
+        End Using
+        settings.Reload()
+    End Sub
+
+    <Fact>
+    Public Sub OptionStringFollowsTheTabsAndAPresetReplacesVideoAndAudio()
+        Using form As frmMain = ShowMainWindow()
+            form.optVideoQuality.Checked = True
+            form.txtVideoQuality.Text = "7"
+            form.chkResize.Checked = True
+            form.cmbWidth.Text = "320"
+            form.chkNoAudio.Checked = True
+            form.txtMetaTitle.Text = " My ""best"" clip "
+            Assert.Contains(" --videoquality 7 --width 320 --pp default --audiobitrate 128 --noaudio --contact ", form.Arguments)
+            Assert.EndsWith(" --title ""My \""best\"" clip""", form.Arguments)
+            Assert.Equal(form.Arguments, form.txtArguments.Text)
+
+            form.ddlPreset.SelectedIndex = 1
+            Assert.StartsWith("-p preview --contact ", form.Arguments)
+            Assert.DoesNotContain("--videoquality", form.Arguments)
+            Assert.DoesNotContain("--noaudio", form.Arguments)
+            Assert.EndsWith(" --title ""My \""best\"" clip""", form.Arguments)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OutputNamesTakeTheExtensionSpacesCapitalsAndSourceFolder()
+        Dim source As String = Path.Combine(NewFolder(), "Trip")
+        Directory.CreateDirectory(source)
+        Dim output As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            form.lstFiles.Items.Add(MakeClip(Path.Combine(source, "my_first_clip.avi")))
+            form.dlgOutputFolder.SelectedPath = output
+            form.txtOutputPath.Text = output
+            form.cmbFileExtension.Text = ".ogg"
+            form.chkReplaceUnderscores.Checked = True
+            form.chkCapitalise.Checked = True
+            form.chkCopySourceFolder.Checked = True
+
+            form.GetInputFiles()
+            Assert.True(form.GetOutputFileNames())
+
+            Dim paths As String() = DirectCast(Field(form, "OutputFilePaths"), String())
+            Assert.Equal(Path.Combine(output, "Trip", "My First Clip.ogg"), paths(0), ignoreCase:=True)
+            Assert.Contains("My First Clip", paths(0))
+            Assert.True(Directory.Exists(Path.Combine(output, "Trip")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DropAddsMediaFilesFromFoldersOnceAndRemoveTakesThemOff()
+        Dim folder As String = NewFolder()
+        Directory.CreateDirectory(Path.Combine(folder, "sub"))
+        Dim clip As String = Path.Combine(folder, "a.avi")
+        File.WriteAllText(clip, "")
+        File.WriteAllText(Path.Combine(folder, "notes.txt"), "")
+        File.WriteAllText(Path.Combine(folder, "sub", "b.MKV"), "")
+        Using form As frmMain = ShowMainWindow()
+            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {folder, clip}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)
+            GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.lstFiles, New Object() {drop})
+            Assert.Equal(New Object() {clip, Path.Combine(folder, "sub", "b.MKV")}, form.lstFiles.Items.Cast(Of Object)())
+
+            form.lstFiles.SelectedIndex = 0
+            form.cmdRemove.PerformClick()
+            Assert.Equal(New Object() {Path.Combine(folder, "sub", "b.MKV")}, form.lstFiles.Items.Cast(Of Object)())
+
+            form.cmdClear.PerformClick()
+            Assert.Empty(form.lstFiles.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensABoxThatOKCloses()
+        Using form As frmMain = ShowMainWindow()
+            form.cmdAbout.PerformClick()
+            Application.DoEvents()
+            Dim about As frmAbout = Application.OpenForms.OfType(Of frmAbout)().Single()
+            Assert.Equal("TheoraConverterDotNet", about.lblProductName.Text)
+            about.cmdOK.PerformClick()
+            Application.DoEvents()
+            Assert.Empty(Application.OpenForms.OfType(Of frmAbout)())
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+''' <summary>
+''' Starts the main window as the program does and runs what the tests need beside it.
+''' </summary>
+Friend Module Ui
+
+    ''' <summary>
+    ''' A new main window, shown; Show raises Load.
+    ''' </summary>
+    Function ShowMainWindow() As frmMain
+        Dim form As New frmMain()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ''' <summary>
+    ''' Pumps the window messages, which the encode threads Invoke through, until done is True.
+    ''' </summary>
+    Sub WaitUntil(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
+        Dim deadline As DateTime = Now.AddSeconds(seconds)
+        While Not done() AndAlso Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.True(done(), "timed out")
+    End Sub
+
+    Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    Function Run(ByVal program As String, ByVal arguments As String) As String
+        Dim info As New ProcessStartInfo(program, arguments)
+        info.UseShellExecute = False
+        info.RedirectStandardOutput = True
+        Using p As Process = Process.Start(info)
+            Dim output As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return output
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' A small video with sound, made by ffmpeg.
+    ''' </summary>
+    Function MakeClip(ByVal filePath As String, Optional ByVal seconds As Integer = 1) As String
+        Run("ffmpeg", String.Format("-nostdin -y -loglevel error -f lavfi -i testsrc=size=160x120:rate=25:duration={0} -f lavfi -i sine=duration={0} -c:v mpeg4 -c:a mp3 ""{1}""", seconds, filePath))
+        Return filePath
+    End Function
+
+End Module
