@@ -120,7 +120,7 @@ Partial Public Class frmMain
                 sbArgs.Append(" --pp ")
                 ' A selected preset stands in for the individual deringing and deblocking filters,
                 ' but the deinterlacing and other filters after this If are still added.
-                If cmbPostProcessingPresets.Text.Length Then
+                If cmbPostProcessingPresets.SelectedIndex > 0 Then
                     sbArgs.Append(cmbPostProcessingPresets.SelectedValue)
                     sbArgs.Append(",")
                 Else

@@ -44,6 +44,19 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub PostprocessingNoneWritesTheCheckedFiltersAndAPresetStandsInForThem()
+        Using form As frmMain = ShowMainWindow()
+            form.cmbPostProcessingPresets.SelectedIndex = 0
+            form.chkDering.Checked = True
+            form.chkLinblenddeint.Checked = True
+            Assert.Contains(" --pp dering:autoq,linblenddeint:autoq --audiobitrate ", form.Arguments)
+
+            form.cmbPostProcessingPresets.SelectedIndex = 2
+            Assert.Contains(" --pp fast,linblenddeint:autoq --audiobitrate ", form.Arguments)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OutputNamesTakeTheExtensionSpacesCapitalsAndSourceFolder()
         Dim source As String = Path.Combine(NewFolder(), "Trip")
         Directory.CreateDirectory(source)
