@@ -57,7 +57,7 @@ Partial Public Class frmMain
     End Sub
     ''' <summary>
     ''' Each array gets one slot per list item, and the index matches the list position. A missing
-    ''' file leaves its path and name as Nothing and its size as 0.
+    ''' file keeps its path and name and gets a size of 0; its encode fails and is logged.
     ''' </summary>
     Public Sub GetInputFiles()
         ReDim InputFilePaths(0 To lstFiles.Items.Count - 1)
@@ -65,9 +65,9 @@ Partial Public Class frmMain
         ReDim InputFileSizes(0 To lstFiles.Items.Count - 1)
         Dim i As Integer = 0
         For i = 0 To lstFiles.Items.Count - 1
+            InputFilePaths(i) = lstFiles.Items(i).ToString
+            InputFileNames(i) = GetFileName(lstFiles.Items(i).ToString)
             If My.Computer.FileSystem.FileExists(lstFiles.Items(i).ToString) Then
-                InputFilePaths(i) = lstFiles.Items(i).ToString
-                InputFileNames(i) = GetFileName(lstFiles.Items(i).ToString)
                 InputFileSizes(i) = My.Computer.FileSystem.GetFileInfo(InputFilePaths(i)).Length
             Else
                 'file was not found, treat as 0 bytes long, will result in an error

@@ -570,10 +570,10 @@ Partial Public Class frmMain
                     info.Process.Close()
                 End If
             Next
+            'release the semaphore slots that the killed encodes held
+            If processInfos.Count > 0 Then semaphore.Release(processInfos.Count)
             'clear the list of processes
             processInfos.Clear()
-            'release the semaphore for all of the threads
-            semaphore.Release(Environment.ProcessorCount)
 
         End SyncLock
     End Sub

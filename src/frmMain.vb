@@ -178,16 +178,8 @@ Partial Public Class frmMain
     Private Const formatCompleted As String = "{0}Completed:  '{1}', ({2:###,###,###,###.#} MB) in {3:###,###.#} minutes."
     Private Const formatConverting As String = "{0}Converting: '{1}', ({2:###,###,###,###.#} MB)"
     Private Const formatOutputDir As String = "Output Directory: {0}{1}"
-    ''' <summary>
-    ''' Index {1} is never referenced, so the argument in that slot is ignored. String.Format still
-    ''' needs an argument for every index used, so callers must pass at least three values.
-    ''' </summary>
-    Private Const formatFileNotFound As String = "{0}Error - output file not found: {2}"
-    ''' <summary>
-    ''' As with formatFileNotFound, {1} is skipped, but four arguments are required because {3} is
-    ''' used.
-    ''' </summary>
-    Private Const formatErrorMessage As String = "{0}Error Processing file: {2}. {3}"
+    Private Const formatFileNotFound As String = "{0}Error - output file not found: {1}"
+    Private Const formatErrorMessage As String = "{0}Error Processing file: {1}. {2}"
 
     ''' <summary>
     ''' 1024 * 1024 bytes. Dividing a byte count by this gives the figure shown in the "MB"

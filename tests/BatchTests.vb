@@ -1,0 +1,91 @@
+Imports System.Reflection
+
+Public Class BatchTests
+
+    Private Shared Function Progress(ByVal form As frmMain) As frmProgress
+        Return DirectCast(GetType(frmMain).GetField("frmProg", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), frmProgress)
+    End Function
+
+    ''' <summary>
+    ''' Lists the files, names the output folder and clicks Start.
+    ''' </summary>
+    Private Shared Function StartBatch(ByVal form As frmMain, ByVal output As String, ByVal ParamArray files As String()) As frmProgress
+        form.lstFiles.Items.AddRange(files)
+        form.dlgOutputFolder.SelectedPath = output
+        form.txtOutputPath.Text = output
+        form.cmdStart.PerformClick()
+        Return Progress(form)
+    End Function
+
+    <Fact>
+    Public Sub ABatchEncodesEveryFileAndClosingTheProgressBringsTheMainWindowBack()
+        Dim folder As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            form.chkReplaceUnderscores.Checked = True
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "two_words.avi")), MakeClip(Path.Combine(folder, "second.avi")))
+            Assert.False(form.Visible)
+            WaitUntil(Function() progress.lblFinished.Visible)
+
+            Assert.Equal("2", progress.lblCurrentFileNumber.Text)
+            Assert.Equal("2", progress.lblTotalFiles.Text)
+            Assert.Contains("Completed:  'two words.ogv'", progress.txtLog.Text)
+            Assert.Contains("Completed:  'second.ogv'", progress.txtLog.Text)
+            For Each name As String In {"two words.ogv", "second.ogv"}
+                Assert.Contains("codec_name=theora", Run("ffprobe", String.Format("-v error -show_entries stream=codec_name ""{0}""", Path.Combine(folder, name))))
+            Next
+            Assert.Contains("Completed:  'second.ogv'", File.ReadAllText(Path.Combine(folder, "TheoraConverterDotNet.log")))
+
+            progress.Close()
+            Application.DoEvents()
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AMissingFileIsLoggedAndTheBatchStillEnds()
+        Dim folder As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            Dim progress As frmProgress = StartBatch(form, folder, Path.Combine(folder, "gone.avi"), MakeClip(Path.Combine(folder, "here.avi")))
+            WaitUntil(Function() progress.lblFinished.Visible)
+
+            Assert.Contains("Error - output file not found: ", progress.txtLog.Text)
+            Assert.Contains("Completed:  'here.ogv'", progress.txtLog.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AbortAllStopsARunningEncode()
+        Dim folder As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            ' A large picture keeps the encoder busy long enough to be aborted.
+            form.chkResize.Checked = True
+            form.cmbWidth.Text = "1920"
+            form.cmbHeight.Text = "1080"
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "long.avi"), 20))
+            Dim running As ArrayList = DirectCast(GetType(frmMain).GetField("processInfos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), ArrayList)
+            WaitUntil(Function() running.Count = 1)
+            Dim id As Integer = DirectCast(running(0), ProcessInfo).Process.Id
+
+            progress.cmdAbortAll.PerformClick()
+
+            Assert.True(form.AbortedAll)
+            WaitUntil(Function() Not Process.GetProcesses().Any(Function(p) p.Id = id), 10)
+            Assert.False(progress.lblFinished.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShutdownChosenIsRequestedAtTheEndOfTheBatch()
+        Dim folder As String = NewFolder()
+        Dim record As String = Path.Combine(folder, "shutdown.log")
+        Environment.SetEnvironmentVariable("SHUTDOWN_LOG", record)
+        Using form As frmMain = ShowMainWindow()
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "clip.avi")))
+            progress.chkShutdown.Checked = True
+            WaitUntil(Function() progress.lblFinished.Visible AndAlso File.Exists(record))
+
+            Assert.StartsWith("/s /f /t 15", File.ReadAllText(record))
+        End Using
+    End Sub
+
+End Class
