@@ -107,6 +107,10 @@ Partial Public Class frmMain
                     chkFullyrange.Checked OrElse _
                     chkHadeblock.Checked OrElse _
                     chkHdeblock.Checked OrElse _
+                    chkVadeblock.Checked OrElse _
+                    chkVdeblock.Checked OrElse _
+                    chkX1hdeblock.Checked OrElse _
+                    chkX1vdeblock.Checked OrElse _
                     chkLinblenddeint.Checked OrElse _
                     chkLinipoldeint.Checked OrElse _
                     chkLowpass5.Checked OrElse _

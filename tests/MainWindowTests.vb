@@ -47,6 +47,10 @@ Public Class MainWindowTests
     Public Sub PostprocessingNoneWritesTheCheckedFiltersAndAPresetStandsInForThem()
         Using form As frmMain = ShowMainWindow()
             form.cmbPostProcessingPresets.SelectedIndex = 0
+            form.chkVdeblock.Checked = True
+            Assert.Contains(" --pp vdeblock:autoq --audiobitrate ", form.Arguments)
+
+            form.chkVdeblock.Checked = False
             form.chkDering.Checked = True
             form.chkLinblenddeint.Checked = True
             Assert.Contains(" --pp dering:autoq,linblenddeint:autoq --audiobitrate ", form.Arguments)
