@@ -107,6 +107,29 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub AddTakesSeveralFilesOnceAndBrowseChoosesTheOutputFolder()
+        Dim folder As String = NewFolder()
+        Dim first As String = Path.Combine(folder, "a.avi")
+        Dim second As String = Path.Combine(folder, "b.avi")
+        File.WriteAllText(first, "")
+        File.WriteAllText(second, "")
+        Dim settings = Global.TheoraConverterDotNet.My.MySettings.Default
+        Using form As frmMain = ShowMainWindow()
+            form.lstFiles.Items.Add(first)
+            AnswerNextDialog(Sub(dialog) Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = String.Format("""{0}"" ""{1}""", first, second), "Open")
+            form.cmdAdd.PerformClick()
+            Assert.Equal(New Object() {first, second}, form.lstFiles.Items.Cast(Of Object)())
+            Assert.Equal(folder, settings.LastUsedInputFolder)
+
+            form.dlgOutputFolder.SelectedPath = folder
+            AnswerNextDialog(Sub(dialog) Return, "OK")
+            form.cmdOutputPath.PerformClick()
+            Assert.Equal(folder, form.txtOutputPath.Text)
+            Assert.Equal(folder, settings.LastUsedOutputFolder)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AboutOpensABoxThatOKCloses()
         Using form As frmMain = ShowMainWindow()
             form.cmdAbout.PerformClick()

@@ -50,4 +50,25 @@ Friend Module Ui
         Return filePath
     End Function
 
+    ''' <summary>
+    ''' Answers the next dialog that opens: answer fills it in, then its button with the text
+    ''' button is clicked.
+    ''' </summary>
+    Sub AnswerNextDialog(ByVal answer As Action(Of Form), ByVal button As String)
+        Dim timer As New Timer()
+        timer.Interval = 200
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   If dialog Is Nothing Then Return
+                                   timer.Dispose()
+                                   answer(dialog)
+                                   Controls(dialog).OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
+
+    Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+
 End Module
