@@ -42,13 +42,17 @@ Public Class BatchTests
     End Sub
 
     <Fact>
-    Public Sub AMissingFileIsLoggedAndTheBatchStillEnds()
+    Public Sub AMissingFileAndAFailedEncodeAreLoggedAndTheBatchStillEnds()
         Dim folder As String = NewFolder()
+        File.WriteAllText(Path.Combine(folder, "bad.avi"), "not a video")
+        File.WriteAllText(Path.Combine(folder, "bad.ogv"), "")
         Using form As frmMain = ShowMainWindow()
-            Dim progress As frmProgress = StartBatch(form, folder, Path.Combine(folder, "gone.avi"), MakeClip(Path.Combine(folder, "here.avi")))
+            AnswerNextDialog(Sub(dialog) Assert.Equal("Overwrite Existing Files?", dialog.Text), "Yes")
+            Dim progress As frmProgress = StartBatch(form, folder, Path.Combine(folder, "gone.avi"), Path.Combine(folder, "bad.avi"), MakeClip(Path.Combine(folder, "here.avi")))
             WaitUntil(Function() progress.lblFinished.Visible)
 
-            Assert.Contains("Error - output file not found: ", progress.txtLog.Text)
+            Assert.Contains("Error - output file not found: " + Path.Combine(folder, "gone.ogv"), progress.txtLog.Text)
+            Assert.Contains("Error Processing file: " + Path.Combine(folder, "bad.ogv") + ". Error processing file", progress.txtLog.Text)
             Assert.Contains("Completed:  'here.ogv'", progress.txtLog.Text)
         End Using
     End Sub
