@@ -1,9 +1,7 @@
-Imports System.Reflection
-
 Public Class BatchTests
 
     Private Shared Function Progress(ByVal form As frmMain) As frmProgress
-        Return DirectCast(GetType(frmMain).GetField("frmProg", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), frmProgress)
+        Return DirectCast(Field(form, "frmProg"), frmProgress)
     End Function
 
     ''' <summary>
@@ -66,7 +64,7 @@ Public Class BatchTests
             form.cmbWidth.Text = "1920"
             form.cmbHeight.Text = "1080"
             Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "long.avi"), 20))
-            Dim running As ArrayList = DirectCast(GetType(frmMain).GetField("processInfos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), ArrayList)
+            Dim running As ArrayList = DirectCast(Field(form, "processInfos"), ArrayList)
             WaitUntil(Function() running.Count = 1)
             Dim id As Integer = DirectCast(running(0), ProcessInfo).Process.Id
 

@@ -2,10 +2,6 @@ Imports System.Reflection
 
 Public Class MainWindowTests
 
-    Private Shared Function Field(ByVal form As frmMain, ByVal name As String) As Object
-        Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
-    End Function
-
     <Fact>
     Public Sub StartOpensTheTabsWithTheLastFoldersAndTheDefaultOptions()
         Dim settings = Global.TheoraConverterDotNet.My.MySettings.Default

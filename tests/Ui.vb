@@ -25,6 +25,13 @@ Friend Module Ui
         Assert.True(done(), "timed out")
     End Sub
 
+    ''' <summary>
+    ''' A private field of the main window, read as the program left it.
+    ''' </summary>
+    Function Field(ByVal form As frmMain, ByVal name As String) As Object
+        Return GetType(frmMain).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+    End Function
+
     Function NewFolder() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
