@@ -102,10 +102,10 @@ Partial Public Class frmMain
     ''' Run through cmd: /c makes the shell exit once the command line finishes, and &amp;&amp;
     ''' starts the encoder only if the title command succeeds. {0} is the input path, {1} the
     ''' encoder arguments and {2} the output path. {2} is used twice, once as the window title and
-    ''' once after -o.
+    ''' once after -o; both are quoted, so an &amp; in a file name ends no command.
     ''' </summary>
     Private Const formatArgs As String = _
-        "/c title {2} && ffmpeg2theora ""{0}"" {1} -o ""{2}"""
+        "/c title ""{2}"" && ffmpeg2theora ""{0}"" {1} -o ""{2}"""
 
     ''' <summary>
     ''' The launched process is the command interpreter, not the encoder. The encoder name inside

@@ -20,15 +20,16 @@ Public Class BatchTests
         Dim folder As String = NewFolder()
         Using form As frmMain = ShowMainWindow()
             form.chkReplaceUnderscores.Checked = True
-            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "two_words.avi")), MakeClip(Path.Combine(folder, "second.avi")))
+            ' The & of a name stays in the title words that cmd is given, and ends no command there.
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "two_words & more.avi")), MakeClip(Path.Combine(folder, "second.avi")))
             Assert.False(form.Visible)
             WaitUntil(Function() progress.lblFinished.Visible)
 
             Assert.Equal("2", progress.lblCurrentFileNumber.Text)
             Assert.Equal("2", progress.lblTotalFiles.Text)
-            Assert.Contains("Completed:  'two words.ogv'", progress.txtLog.Text)
+            Assert.Contains("Completed:  'two words & more.ogv'", progress.txtLog.Text)
             Assert.Contains("Completed:  'second.ogv'", progress.txtLog.Text)
-            For Each name As String In {"two words.ogv", "second.ogv"}
+            For Each name As String In {"two words & more.ogv", "second.ogv"}
                 Assert.Contains("codec_name=theora", Run("ffprobe", String.Format("-v error -show_entries stream=codec_name ""{0}""", Path.Combine(folder, name))))
             Next
             Assert.Contains("Completed:  'second.ogv'", File.ReadAllText(Path.Combine(folder, "TheoraConverterDotNet.log")))
