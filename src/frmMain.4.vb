@@ -362,13 +362,13 @@ Partial Public Class frmMain
     End Sub
 
     Friend Sub CurrentDomain_UnhandledException(ByVal sender As Object, ByVal e As UnhandledExceptionEventArgs)
-        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, CType(sender, System.Diagnostics.Process).StartInfo.FileName, CType(sender, System.Diagnostics.Process).StartInfo.Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, frmProg.txtLog.Text))
-        LogToFile(String.Format(formatUnhandledException, CType(sender, System.Diagnostics.Process).StartInfo.FileName, CType(sender, System.Diagnostics.Process).StartInfo.Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, frmProg.txtLog.Text))
+        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
+        LogToFile(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
     End Sub
 
     Friend Sub CurrentThread_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs)
-        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, CType(sender, System.Diagnostics.Process).StartInfo.FileName, CType(sender, System.Diagnostics.Process).StartInfo.Arguments, vbNewLine, e.Exception.Message, frmProg.txtLog.Text))
-        LogToFile(String.Format(formatUnhandledException, CType(sender, System.Diagnostics.Process).StartInfo.FileName, CType(sender, System.Diagnostics.Process).StartInfo.Arguments, vbNewLine, e.Exception.Message, frmProg.txtLog.Text))
+        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
+        LogToFile(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
         ' Keeps the application running after the exception has been logged.
         e.ExitApplication = False
     End Sub
@@ -438,8 +438,9 @@ Partial Public Class frmMain
                         info.ErrorMessage = String.Format("Error processing file{0}: {1} {2}", theProcess.ExitCode, theProcess.StartInfo.FileName, theProcess.StartInfo.Arguments)
                     End If
 
-                    'log the file completetion
-                    Me.Invoke(New Completion(AddressOf LogTheFileCompletion), info)
+                    'log the file completetion; BeginInvoke, as the window may be waiting for
+                    'this lock in Abort All or on closing
+                    Me.BeginInvoke(New Completion(AddressOf LogTheFileCompletion), info)
 
                     info.Process.Close()
                     ' Removing the entry inside the For Each is only valid because the loop is
@@ -473,9 +474,10 @@ Partial Public Class frmMain
 
         ' When the progress form is hidden it is not invoked; only its finished flag is set.
         If frmProg.Visible Then
-            'invoke the form to show the end of processing label
+            'invoke the form to show the end of processing label; this runs under the list
+            'lock, so BeginInvoke, as for the file completion
             Dim f As frmProgress = frmProg
-            frmProg.Invoke(New MultithreadedFormUpdate(AddressOf f.InvokedFinishProcessingWithSpeed))
+            frmProg.BeginInvoke(New MultithreadedFormUpdate(AddressOf f.InvokedFinishProcessingWithSpeed))
         Else
             frmProg.finished = True
         End If

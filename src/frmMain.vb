@@ -166,8 +166,9 @@ Partial Public Class frmMain
 #Region " Private Constants "
 
     ''' <summary>
-    ''' {4} comes first in the text although it is the last argument. Keep the argument order fixed
-    ''' when editing the wording.
+    ''' {4} comes first in the text although it is the last argument: the newline that starts the
+    ''' entry, as {0} does in the formats below. Keep the argument order fixed when editing the
+    ''' wording.
     ''' </summary>
     Private Const formatUnhandledException As String = "{4}Error Processing File: ""{0} {1}""{2}{3}"
     ''' <summary>

@@ -78,6 +78,49 @@ Public Class BatchTests
     End Sub
 
     <Fact>
+    Public Sub AnEncodeThatEndsWhileTheWindowIsBusyLeavesTheListFreeForAbortAllAndClosing()
+        Dim folder As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "clip.avi")))
+            Dim running As ArrayList = DirectCast(Field(form, "processInfos"), ArrayList)
+            WaitUntil(Function() running.Count = 1)
+
+            ' The window pumps no messages while the encode ends, as when it is busy in Abort All.
+            Dim deadline As DateTime = Now.AddSeconds(10)
+            While running.Count > 0 AndAlso Now < deadline
+                Threading.Thread.Sleep(20)
+            End While
+            Dim listFree As Boolean = Threading.Monitor.TryEnter(running.SyncRoot)
+            If listFree Then Threading.Monitor.Exit(running.SyncRoot)
+
+            WaitUntil(Function() progress.lblFinished.Visible)
+            Assert.True(listFree, "the exit handler holds the list while it waits for the window")
+            Assert.Contains("Completed:  'clip.ogv'", progress.txtLog.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnUnhandledExceptionIsLoggedOnceAndTheProgramGoesOn()
+        Dim folder As String = NewFolder()
+        Using form As frmMain = ShowMainWindow()
+            Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "clip.avi")))
+            WaitUntil(Function() progress.lblFinished.Visible)
+
+            form.CurrentDomain_UnhandledException(AppDomain.CurrentDomain, New UnhandledExceptionEventArgs(New IOException("disk full"), False))
+            Dim uiThread As New Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs(True, New InvalidOperationException("bad state"))
+            form.CurrentThread_UnhandledException(Global.TheoraConverterDotNet.My.MyProject.Application, uiThread)
+
+            Assert.False(uiThread.ExitApplication)
+            For Each log As String In {progress.txtLog.Text, File.ReadAllText(Path.Combine(folder, "TheoraConverterDotNet.log"))}
+                Assert.Contains("Error Processing File: ""cmd ", log)
+                Assert.Contains("disk full", log)
+                Assert.Contains("bad state", log)
+                Assert.Single(Text.RegularExpressions.Regex.Matches(log, "Completed:"))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ShutdownChosenIsRequestedAtTheEndOfTheBatch()
         Dim folder As String = NewFolder()
         Dim record As String = Path.Combine(folder, "shutdown.log")
