@@ -16,8 +16,9 @@ Partial Public Class frmMain
 
 
         ' Drops one trailing backslash by turning it into a space and trimming, so "C:\Out\"
-        ' becomes "C:\Out". The trim also strips leading and trailing spaces.
-        If Path <> "" AndAlso (Mid(Path, Len(Path)) = "\") Then
+        ' becomes "C:\Out"; a drive root such as "C:\" keeps it. The trim also strips leading and
+        ' trailing spaces.
+        If Path <> "" AndAlso (Mid(Path, Len(Path)) = "\") AndAlso Not Path.EndsWith(":\") Then
             Mid(Path, Len(Path)) = " "
             Path = Trim(Path)
         End If

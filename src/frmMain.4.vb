@@ -289,8 +289,10 @@ Partial Public Class frmMain
         Completed = 0 'reset the count of how many files have been completed
         AbortedAll = False
 
-        'setup some global exception logging that we can catch errors with
+        'setup some global exception logging that we can catch errors with, once for all batches
+        RemoveHandler My.Application.UnhandledException, AddressOf CurrentThread_UnhandledException
         AddHandler My.Application.UnhandledException, AddressOf CurrentThread_UnhandledException
+        RemoveHandler AppDomain.CurrentDomain.UnhandledException, AddressOf CurrentDomain_UnhandledException
         AddHandler AppDomain.CurrentDomain.UnhandledException, AddressOf CurrentDomain_UnhandledException
 
         'reset the progress form and log the output file
@@ -318,7 +320,7 @@ Partial Public Class frmMain
                 writer.Close()
             End Using
         Catch ex As Exception
-            frmProg.txtLog.AppendText("Error logging to file: " + ex.Message)
+            frmProg.Invoke(New Action(Of String)(AddressOf frmProg.txtLog.AppendText), "Error logging to file: " + ex.Message)
         End Try
 
         ' encode each file in the input files listing

@@ -63,6 +63,7 @@ Public Class MainWindowTests
         Dim output As String = NewFolder()
         Using form As frmMain = ShowMainWindow()
             form.lstFiles.Items.Add(MakeClip(Path.Combine(source, "my_first_clip.avi")))
+            form.lstFiles.Items.Add(Path.Combine(source, "gone.avi"))
             form.dlgOutputFolder.SelectedPath = output
             form.txtOutputPath.Text = output
             form.cmbFileExtension.Text = ".ogg"
@@ -76,6 +77,7 @@ Public Class MainWindowTests
             Dim paths As String() = DirectCast(Field(form, "OutputFilePaths"), String())
             Assert.Equal(Path.Combine(output, "Trip", "My First Clip.ogg"), paths(0), ignoreCase:=True)
             Assert.Contains("My First Clip", paths(0))
+            Assert.Equal(Path.Combine(output, "Trip", "Gone.ogg"), paths(1), ignoreCase:=True)
             Assert.True(Directory.Exists(Path.Combine(output, "Trip")))
         End Using
     End Sub
