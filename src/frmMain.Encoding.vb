@@ -364,13 +364,13 @@ Partial Public Class frmMain
     End Sub
 
     Friend Sub CurrentDomain_UnhandledException(ByVal sender As Object, ByVal e As UnhandledExceptionEventArgs)
-        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
-        LogToFile(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
+        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, commandInterpreter, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
+        LogToFile(String.Format(formatUnhandledException, commandInterpreter, Arguments, vbNewLine, CType(e.ExceptionObject, Exception).Message, vbNewLine))
     End Sub
 
     Friend Sub CurrentThread_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs)
-        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
-        LogToFile(String.Format(formatUnhandledException, ffmpeg2theora, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
+        frmProg.txtLog.AppendText(String.Format(formatUnhandledException, commandInterpreter, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
+        LogToFile(String.Format(formatUnhandledException, commandInterpreter, Arguments, vbNewLine, e.Exception.Message, vbNewLine))
         ' Keeps the application running after the exception has been logged.
         e.ExitApplication = False
     End Sub
@@ -391,7 +391,7 @@ Partial Public Class frmMain
         proc.EnableRaisingEvents = True
 
         proc.StartInfo.Arguments = info.Arguments
-        proc.StartInfo.FileName = ffmpeg2theora
+        proc.StartInfo.FileName = commandInterpreter
         proc.StartInfo.UseShellExecute = False
         proc.StartInfo.LoadUserProfile = False
         proc.StartInfo.ErrorDialog = False

@@ -112,7 +112,7 @@ Partial Public Class frmMain
     ''' formatArgs is resolved by cmd, so it must be findable from the process's working directory
     ''' or PATH.
     ''' </summary>
-    Private Const ffmpeg2theora As String = "cmd"
+    Private Const commandInterpreter As String = "cmd"
 
 #End Region
 
