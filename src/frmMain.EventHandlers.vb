@@ -50,26 +50,26 @@ Partial Public Class frmMain
         ' BindingContext, and picking an option in one combo would change all of them. Clone
         ' copies only the array, so the Item objects are still shared and must not be changed in
         ' place.
-        Dim postprocsum As Item() = { _
+        Dim postprocOptions As Item() = { _
       New Item("autoq", "autoq - CPU power dependent enabler"), _
       New Item("noluma", "noluma - luma filtering disabled"), _
       New Item("chrom", "chrom - chrominance filtering enabled"), _
       New Item("nochrom", "nochrom - chrominance filtering disabled") _
       }
 
-        Me.cmbCubicipoldeint.DataSource = postprocsum.Clone
-        Me.cmbDeringing.DataSource = postprocsum.Clone
-        Me.cmbFfmpegdeint.DataSource = postprocsum.Clone
-        Me.cmbHadeblock.DataSource = postprocsum.Clone
-        Me.cmbHdeblock.DataSource = postprocsum.Clone
-        Me.cmbLinblenddeint.DataSource = postprocsum.Clone
-        Me.cmbLinipoldeint.DataSource = postprocsum.Clone
-        Me.cmbLowpass5.DataSource = postprocsum.Clone
-        Me.cmbMediandeint.DataSource = postprocsum.Clone
-        Me.cmbVadeblock.DataSource = postprocsum.Clone
-        Me.cmbVdeblock.DataSource = postprocsum.Clone
-        Me.cmbX1hdeblock.DataSource = postprocsum.Clone
-        Me.cmbX1vdeblock.DataSource = postprocsum.Clone
+        Me.cmbCubicipoldeint.DataSource = postprocOptions.Clone
+        Me.cmbDeringing.DataSource = postprocOptions.Clone
+        Me.cmbFfmpegdeint.DataSource = postprocOptions.Clone
+        Me.cmbHadeblock.DataSource = postprocOptions.Clone
+        Me.cmbHdeblock.DataSource = postprocOptions.Clone
+        Me.cmbLinblenddeint.DataSource = postprocOptions.Clone
+        Me.cmbLinipoldeint.DataSource = postprocOptions.Clone
+        Me.cmbLowpass5.DataSource = postprocOptions.Clone
+        Me.cmbMediandeint.DataSource = postprocOptions.Clone
+        Me.cmbVadeblock.DataSource = postprocOptions.Clone
+        Me.cmbVdeblock.DataSource = postprocOptions.Clone
+        Me.cmbX1hdeblock.DataSource = postprocOptions.Clone
+        Me.cmbX1vdeblock.DataSource = postprocOptions.Clone
 
         Me.cmbCubicipoldeint.ValueMember = "Value"
         Me.cmbCubicipoldeint.DisplayMember = "Text"
@@ -134,7 +134,7 @@ Partial Public Class frmMain
         My.Settings.Save()
     End Sub
 
-    Private Sub dlgFileOpen_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dlgInputFiles.FileOk
+    Private Sub dlgInputFiles_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dlgInputFiles.FileOk
         ' Save application settings of last used Input dir
         My.Settings.LastUsedInputFolder = Path.GetDirectoryName(Me.dlgInputFiles.FileNames(0))
         My.Settings.Save()
@@ -304,7 +304,7 @@ Partial Public Class frmMain
         ConstructArguments()
     End Sub
 
-    Private Sub PostProcessingCheckbox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDering.CheckedChanged
+    Private Sub chkDering_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDering.CheckedChanged
         ConstructArguments()
     End Sub
 
@@ -340,11 +340,11 @@ Partial Public Class frmMain
         ConstructArguments()
     End Sub
 
-    Private Sub cmbX1hdeblockOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbX1hdeblock.SelectedIndexChanged
+    Private Sub cmbX1hdeblock_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbX1hdeblock.SelectedIndexChanged
         ConstructArguments()
     End Sub
 
-    Private Sub cmbX1vdeblockOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbX1vdeblock.SelectedIndexChanged
+    Private Sub cmbX1vdeblock_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbX1vdeblock.SelectedIndexChanged
         ConstructArguments()
     End Sub
 
