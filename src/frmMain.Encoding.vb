@@ -502,9 +502,9 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub LogCurrentFileStart(ByVal fileIndex As Integer)
-        ' 1048576 is 1024 * 1024, so 5242880 bytes is shown as 5.0.
-        frmProg.txtLog.AppendText(String.Format(formatConverting, vbNewLine, InputFileNames(fileIndex), InputFileSizes(fileIndex) / 1048576.0))
-        LogToFile(String.Format(formatConverting, vbNewLine, InputFileNames(fileIndex), InputFileSizes(fileIndex) / 1048576.0))
+        ' oneMegaByte is 1024 * 1024, so 5242880 bytes is shown as 5.0.
+        frmProg.txtLog.AppendText(String.Format(formatConverting, vbNewLine, InputFileNames(fileIndex), InputFileSizes(fileIndex) / oneMegaByte))
+        LogToFile(String.Format(formatConverting, vbNewLine, InputFileNames(fileIndex), InputFileSizes(fileIndex) / oneMegaByte))
         ' This relies on the label holding an integer, which InitializeProgressForm resets to "0".
         frmProg.lblCurrentFileNumber.Text = (Integer.Parse(frmProg.lblCurrentFileNumber.Text) + 1).ToString
     End Sub
@@ -525,11 +525,11 @@ Partial Public Class frmMain
             If AbortedAll Then
                 ' After an abort, an existing output file is reported with the size it reached
                 ' when the encoder was killed.
-                frmProg.txtLog.AppendText(String.Format(formatAborted, vbNewLine, IO.Path.GetFileName(info.InputFile), fiOutputFile.Length / 1048576.0, length.TotalMinutes))
-                LogToFile(String.Format(formatAborted, vbNewLine, IO.Path.GetFileName(info.InputFile), fiOutputFile.Length / 1048576.0, length.TotalMinutes))
+                frmProg.txtLog.AppendText(String.Format(formatAborted, vbNewLine, IO.Path.GetFileName(info.InputFile), fiOutputFile.Length / oneMegaByte, length.TotalMinutes))
+                LogToFile(String.Format(formatAborted, vbNewLine, IO.Path.GetFileName(info.InputFile), fiOutputFile.Length / oneMegaByte, length.TotalMinutes))
             Else
-                frmProg.txtLog.AppendText(String.Format(formatCompleted, vbNewLine, info.OutputFileName, fiOutputFile.Length / 1048576.0, length.TotalMinutes))
-                LogToFile(String.Format(formatCompleted, vbNewLine, info.OutputFileName, fiOutputFile.Length / 1048576.0, length.TotalMinutes))
+                frmProg.txtLog.AppendText(String.Format(formatCompleted, vbNewLine, info.OutputFileName, fiOutputFile.Length / oneMegaByte, length.TotalMinutes))
+                LogToFile(String.Format(formatCompleted, vbNewLine, info.OutputFileName, fiOutputFile.Length / oneMegaByte, length.TotalMinutes))
             End If
         ElseIf Not My.Computer.FileSystem.FileExists(info.OutputFile) Then
             ' A missing output file is reported even when the exit code was non-zero. The error
