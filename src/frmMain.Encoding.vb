@@ -177,11 +177,11 @@ Partial Public Class frmMain
                     sbArgs.AppendFormat("{0}:{1},", chkLowpass5.Tag, cmbLowpass5.SelectedValue)
                 End If
                 If chkAutolevels.Checked Then
-                    sbArgs.Append(DirectCast(chkAutolevels.Tag, String))
+                    sbArgs.Append(chkAutolevels.Tag)
                     sbArgs.Append(","c)
                 End If
                 If chkFullyrange.Checked Then
-                    sbArgs.Append(DirectCast(chkFullyrange.Tag, String))
+                    sbArgs.Append(chkFullyrange.Tag)
                     sbArgs.Append(","c)
                 End If
                 If chkForceQuant.Checked Then
@@ -478,8 +478,7 @@ Partial Public Class frmMain
         If frmProg.Visible Then
             'invoke the form to show the end of processing label; this runs under the list
             'lock, so BeginInvoke, as for the file completion
-            Dim f As frmProgress = frmProg
-            frmProg.BeginInvoke(New MultithreadedFormUpdate(AddressOf f.InvokedFinishProcessingWithSpeed))
+            frmProg.BeginInvoke(New MultithreadedFormUpdate(AddressOf frmProg.InvokedFinishProcessingWithSpeed))
         Else
             frmProg.finished = True
         End If

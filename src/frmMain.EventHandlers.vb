@@ -214,7 +214,6 @@ Partial Public Class frmMain
             ' DirectCast throws if the drop data is not a string array. Any exception ends the
             ' whole drop with one message.
             Dim values() As String = DirectCast(e.Data.GetData(DataFormats.FileDrop), String())
-            Dim errorLevel As Boolean = False
 
             ' Sorting makes top-level dropped items appear in name order, whatever order the shell
             ' delivered them in. Files found inside folders keep the order returned by
