@@ -132,12 +132,9 @@ Partial Public Class frmMain
     ''' <returns>True if OK to proceed, False if this procedure caused the batch to be cancelled</returns>
     Private Function OverwriteOutputFileDuplicates() As Boolean
 
-        Dim fileAlreadyExists As Boolean
-        Dim MoreThanOneFileAlreadyExists As Boolean
-        Dim sb As Text.StringBuilder
-        sb = New Text.StringBuilder
-        fileAlreadyExists = False
-        MoreThanOneFileAlreadyExists = False
+        Dim fileAlreadyExists As Boolean = False
+        Dim MoreThanOneFileAlreadyExists As Boolean = False
+        Dim sb As New Text.StringBuilder
         ' Every existing target is listed, so the user sees all conflicts in one prompt.
         For itemIndex As Integer = 0 To OutputFilePaths.Length - 1
 
@@ -159,14 +156,12 @@ Partial Public Class frmMain
             Else
                 Plural = String.Empty
             End If
-            Dim msg As String
             ' OverwritePrompt gets a newline as {0}, the indented file list as {1} and the plural
             ' suffix as {2}.
-            msg = String.Format(OverwritePrompt, ControlChars.NewLine, sb.ToString, Plural)
-            Dim dlgResult As Windows.Forms.DialogResult
+            Dim msg As String = String.Format(OverwritePrompt, ControlChars.NewLine, sb.ToString, Plural)
             ' No is the default button, so pressing Enter keeps the existing files and cancels the
             ' batch.
-            dlgResult = MessageBox.Show(Me, msg, "Overwrite Existing Files?", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+            Dim dlgResult As Windows.Forms.DialogResult = MessageBox.Show(Me, msg, "Overwrite Existing Files?", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
             Return (dlgResult = Windows.Forms.DialogResult.Yes)
         Else
             Return True
