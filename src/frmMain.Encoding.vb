@@ -128,24 +128,27 @@ Partial Public Class frmMain
                     sbArgs.Append(cmbPostProcessingPresets.SelectedValue)
                     sbArgs.Append(",")
                 Else
+                    ' The deblocking filters take the difference factor and the flatness threshold
+                    ' after their option; the boxes' prompt spaces are left out of the --pp word.
+                    Dim deblockingThresholds As String = txtDeblockingDifferenceFactor.Text.Trim() & ":" & txtDeblockingFlatnessThreshold.Text.Trim()
                     If chkDering.Checked Then
                         sbArgs.AppendFormat("{0}:{1},", chkDering.Tag, cmbDeringing.SelectedValue)
                     End If
 
                     If chkHadeblock.Checked Then
-                        sbArgs.AppendFormat("{0}:{1},", chkHadeblock.Tag, cmbHadeblock.SelectedValue)
+                        sbArgs.AppendFormat("{0}:{1}:{2},", chkHadeblock.Tag, cmbHadeblock.SelectedValue, deblockingThresholds)
                     End If
 
                     If chkHdeblock.Checked Then
-                        sbArgs.AppendFormat("{0}:{1},", chkHdeblock.Tag, cmbHdeblock.SelectedValue)
+                        sbArgs.AppendFormat("{0}:{1}:{2},", chkHdeblock.Tag, cmbHdeblock.SelectedValue, deblockingThresholds)
                     End If
 
                     If chkVadeblock.Checked Then
-                        sbArgs.AppendFormat("{0}:{1},", chkVadeblock.Tag, cmbVadeblock.SelectedValue)
+                        sbArgs.AppendFormat("{0}:{1}:{2},", chkVadeblock.Tag, cmbVadeblock.SelectedValue, deblockingThresholds)
                     End If
 
                     If chkVdeblock.Checked Then
-                        sbArgs.AppendFormat("{0}:{1},", chkVdeblock.Tag, cmbVdeblock.SelectedValue)
+                        sbArgs.AppendFormat("{0}:{1}:{2},", chkVdeblock.Tag, cmbVdeblock.SelectedValue, deblockingThresholds)
                     End If
 
                     If chkX1hdeblock.Checked Then

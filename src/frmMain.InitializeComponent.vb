@@ -1120,7 +1120,7 @@ Partial Public Class frmMain
         Me.chkHadeblock.Name = "chkHadeblock"
         Me.chkHadeblock.Size = New System.Drawing.Size(185, 17)
         Me.chkHadeblock.TabIndex = 0
-        Me.chkHadeblock.Tag = "hadeblock"
+        Me.chkHadeblock.Tag = "ahdeblock"
         Me.chkHadeblock.Text = "hadeblock - horizontal deblocking"
         Me.chkHadeblock.UseVisualStyleBackColor = True
         '
@@ -1153,7 +1153,7 @@ Partial Public Class frmMain
         Me.chkVadeblock.Name = "chkVadeblock"
         Me.chkVadeblock.Size = New System.Drawing.Size(174, 17)
         Me.chkVadeblock.TabIndex = 0
-        Me.chkVadeblock.Tag = "vadeblock"
+        Me.chkVadeblock.Tag = "avdeblock"
         Me.chkVadeblock.Text = "vadeblock - vertical deblocking"
         Me.chkVadeblock.UseVisualStyleBackColor = True
         '
@@ -1553,7 +1553,7 @@ Partial Public Class frmMain
         Me.chkFullyrange.Name = "chkFullyrange"
         Me.chkFullyrange.Size = New System.Drawing.Size(214, 17)
         Me.chkFullyrange.TabIndex = 13
-        Me.chkFullyrange.Tag = "fullyrange"
+        Me.chkFullyrange.Tag = "autolevels:fullyrange"
         Me.chkFullyrange.Text = "fullyrange - stretch luminance to (0..255)"
         Me.chkFullyrange.UseVisualStyleBackColor = True
         '
@@ -1607,7 +1607,7 @@ Partial Public Class frmMain
         Me.chkForceQuant.Name = "chkForceQuant"
         Me.chkForceQuant.Size = New System.Drawing.Size(158, 17)
         Me.chkForceQuant.TabIndex = 8
-        Me.chkForceQuant.Tag = "forceQuant"
+        Me.chkForceQuant.Tag = "forcequant"
         Me.chkForceQuant.Text = "forceQuant - force quantizer"
         Me.chkForceQuant.UseVisualStyleBackColor = True
         '

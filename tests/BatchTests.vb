@@ -20,6 +20,14 @@ Public Class BatchTests
         Dim folder As String = NewFolder()
         Using form As frmMain = ShowMainWindow()
             form.chkReplaceUnderscores.Checked = True
+            ' Filters that the encoder knows under other names than the boxes show, or as autolevels' option.
+            form.cmbPostProcessingPresets.SelectedIndex = 0
+            form.chkHadeblock.Checked = True
+            form.chkVadeblock.Checked = True
+            form.chkForceQuant.Checked = True
+            form.txtForcedQuantizer.Text = "5"
+            form.chkAutolevels.Checked = True
+            form.chkFullyrange.Checked = True
             ' The & of a name stays in the title words that cmd is given, and ends no command there.
             Dim progress As frmProgress = StartBatch(form, folder, MakeClip(Path.Combine(folder, "two_words & more.avi")), MakeClip(Path.Combine(folder, "second.avi")))
             Assert.False(form.Visible)

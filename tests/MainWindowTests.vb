@@ -44,9 +44,14 @@ Public Class MainWindowTests
         Using form As frmMain = ShowMainWindow()
             form.cmbPostProcessingPresets.SelectedIndex = 0
             form.chkVdeblock.Checked = True
-            Assert.Contains(" --pp vdeblock:autoq --audiobitrate ", form.Arguments)
+            Assert.Contains(" --pp vdeblock:autoq:32:39 --audiobitrate ", form.Arguments)
 
             form.chkVdeblock.Checked = False
+            form.chkHdeblock.Checked = True
+            form.txtDeblockingDifferenceFactor.Text = "20"
+            Assert.Contains(" --pp hdeblock:autoq:20:39 --audiobitrate ", form.Arguments)
+
+            form.chkHdeblock.Checked = False
             form.chkDering.Checked = True
             form.chkLinblenddeint.Checked = True
             Assert.Contains(" --pp dering:autoq,linblenddeint:autoq --audiobitrate ", form.Arguments)
